@@ -217,6 +217,7 @@ Public Class Form1
     End Sub
 
     Private Sub UpdateText1()
+        Me.TextBoxOutput.Text = Results1
     End Sub
 
     ''' <summary>

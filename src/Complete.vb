@@ -1,0 +1,3 @@
+Public Class Complete
+
+End Class

@@ -1,0 +1,3 @@
+Public Class FileError
+
+End Class
