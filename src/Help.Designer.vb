@@ -34,7 +34,7 @@ Partial Class Help
         Me.TextBoxHelp.ReadOnly = True
         Me.TextBoxHelp.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBoxHelp.Size = New System.Drawing.Size(360, 250)
-        Me.TextBoxHelp.TabIndex = 0
+        Me.TextBoxHelp.TabIndex = 1
         Me.TextBoxHelp.Text = ".wii tab, Unscramble:" & vbCrLf & _
             "Browse .wii picks the dump, Save .iso names the image to write. Unscramble to ISO runs Files\unscrambler.exe." & vbCrLf & vbCrLf & _
             ".wii tab, Burn using ImgBurn:" & vbCrLf & _
@@ -51,7 +51,7 @@ Partial Class Help
         Me.ButtonOK.Location = New System.Drawing.Point(297, 268)
         Me.ButtonOK.Name = "ButtonOK"
         Me.ButtonOK.Size = New System.Drawing.Size(75, 23)
-        Me.ButtonOK.TabIndex = 1
+        Me.ButtonOK.TabIndex = 0
         Me.ButtonOK.Text = "OK"
         Me.ButtonOK.UseVisualStyleBackColor = True
         '
