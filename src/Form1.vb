@@ -54,28 +54,27 @@ Public Class Form1
     End Sub
 
     Private Sub ButtonWii_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonWii.Click
-        OpenFileDialogWii.ShowDialog()
+        If OpenFileDialogWii.ShowDialog() <> DialogResult.OK Then Return
         Dim file1 As String = OpenFileDialogWii.FileName
         ' Quoted so a path with spaces stays one argument in the command line built later.
         Me.TextBoxWii.Text = Chr(34) & file1 & Chr(34)
     End Sub
 
     Private Sub ButtonIso_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonIso.Click
-        SaveFileDialogIso.ShowDialog()
+        If SaveFileDialogIso.ShowDialog() <> DialogResult.OK Then Return
         Dim file1 As String = SaveFileDialogIso.FileName
         Me.TextBoxIso.Text = Chr(34) & file1 & Chr(34)
     End Sub
 
     Private Sub ButtonImgBurn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonImgBurn.Click
-        OpenFileDialogBurn.ShowDialog()
+        If OpenFileDialogBurn.ShowDialog() <> DialogResult.OK Then Return
         Dim file1 As String = OpenFileDialogBurn.FileName
         Me.TextBoxImgBurn.Text = Chr(34) & file1 & Chr(34)
     End Sub
     ''' <summary>
-    ''' One tick counter is shared by all three progress timers, and each start button resets it to
-    ''' 0.
+    ''' Each progress timer has its own tick counter, and its start button resets it to 0.
     ''' </summary>
-    Dim teller As Integer
+    Dim teller, teller2, teller3 As Integer
 
     ''' <summary>
     ''' The bar is a time estimate, not real progress. It moves one step per tick, so with the
@@ -137,13 +136,16 @@ Public Class Form1
         Results2 = reader.ReadToEnd()
         writer.Close()
         reader.Close()
+        buildCMDprocess.Close()
         ' Results2 must be set before this call, because UpdateText2 copies it into the output box
         ' on the UI thread.
         Me.Invoke(Finished2)
 
         ' Sets the bar to full when the tool finishes, however far the timer has got.
-        Me.ProgressBar1.Value = 100
-        TimerProgressbar.Stop()
+        Me.Invoke(Sub()
+                      Me.ProgressBar1.Value = 100
+                      TimerProgressbar.Stop()
+                  End Sub)
         player.SoundLocation = "Files\complete.wav"
         player.Load()
         player.Play()
@@ -151,8 +153,9 @@ Public Class Form1
         ' The browse handlers add quotes so cmd keeps paths with spaces together. File APIs need
         ' the bare path, so the quotes are removed before GetFileInfo.
         Dim renew As String = remove2.Replace(Chr(34).ToString, String.Empty)
-        Me.TextBoxIso.Text = renew
+        Me.Invoke(Sub() Me.TextBoxIso.Text = renew)
 
+        If Not File.Exists(Me.TextBoxIso.Text) Then Return
         Dim FileInfo As System.IO.FileInfo
         FileInfo = My.Computer.FileSystem.GetFileInfo(Me.TextBoxIso.Text)
 
@@ -207,6 +210,7 @@ Public Class Form1
         Results1 = reader.ReadToEnd()
         writer.Close()
         reader.Close()
+        buildCMDprocess.Close()
         Me.Invoke(Finished1)
 
 
@@ -235,7 +239,7 @@ Public Class Form1
 
         ' The stream is opened before the Try, so a missing or locked file is not caught here and
         ' reaches the caller as an exception.
-        Dim disc As New FileStream(fName, FileMode.Open)
+        Dim disc As New FileStream(fName, FileMode.Open, FileAccess.Read)
 
         If gmType = "iso" Then
             offset1 = &H0
@@ -272,6 +276,7 @@ Public Class Form1
             gmTitle = GameTitle
             Return True
         Catch ex As Exception
+            disc.Close()
             Return False
         End Try
     End Function
@@ -282,13 +287,13 @@ Public Class Form1
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        OpenFileDialogIso.ShowDialog()
+        If OpenFileDialogIso.ShowDialog() <> DialogResult.OK Then Return
         Dim file1 As String = OpenFileDialogIso.FileName
         Me.TextBoxIso2.Text = Chr(34) & file1 & Chr(34)
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        FolderBrowserDialogWbfs.ShowDialog()
+        If FolderBrowserDialogWbfs.ShowDialog() <> DialogResult.OK Then Return
         Dim file1 As String = FolderBrowserDialogWbfs.SelectedPath
         Me.TextBoxWbfs.Text = Chr(34) & file1 & Chr(34)
     End Sub
@@ -347,24 +352,27 @@ Public Class Form1
         'Type commands to CMD
         writer.WriteLine("Files\wbfs_file -x 1 " + Settings + Settings2 + TextBoxIso2.Text + " convert " + TextBoxWbfs.Text)
         writer.WriteLine("exit")
-        Shell("taskkill /F /IM cmd.exe", AppWinStyle.MinimizedFocus)
 
         Results3 = reader.ReadToEnd()
 
         writer.Close()
         reader.Close()
+        buildCMDprocess.Close()
         Me.Invoke(Finished3)
 
 
-        Me.ProgressBar2.Value = 100
-        TimerProgressbar2.Stop()
+        Me.Invoke(Sub()
+                      Me.ProgressBar2.Value = 100
+                      TimerProgressbar2.Stop()
+                  End Sub)
         player.SoundLocation = "Files\complete.wav"
         player.Load()
         player.Play()
         Dim remove2 As String = Me.TextBoxIso2.Text
         Dim renew As String = remove2.Replace(Chr(34).ToString, String.Empty)
-        Me.TextBoxIso2.Text = renew
+        Me.Invoke(Sub() Me.TextBoxIso2.Text = renew)
 
+        If Not File.Exists(Me.TextBoxIso2.Text) Then Return
         Dim FileInfo As System.IO.FileInfo
         ' Size and game info come from the source ISO, while the location shown is the chosen
         ' output folder, which still has its quotes.
@@ -390,7 +398,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Me.teller = 0
+        Me.teller2 = 0
         TimerProgressbar2.Start()
 
         Dim mThread As New Threading.Thread(AddressOf CMDAutomate3)
@@ -431,17 +439,21 @@ Public Class Form1
         Results4 = reader.ReadToEnd()
         writer.Close()
         reader.Close()
+        buildCMDprocess.Close()
         Me.Invoke(Finished4)
 
-        Me.ProgressBar3.Value = 100
-        TimerProgressbar3.Stop()
+        Me.Invoke(Sub()
+                      Me.ProgressBar3.Value = 100
+                      TimerProgressbar3.Stop()
+                  End Sub)
         player.SoundLocation = "Files\complete.wav"
         player.Load()
         player.Play()
         Dim remove2 As String = Me.TextBoxIso3.Text
         Dim renew As String = remove2.Replace(Chr(34).ToString, String.Empty)
-        Me.TextBoxIso3.Text = renew
+        Me.Invoke(Sub() Me.TextBoxIso3.Text = renew)
 
+        If Not File.Exists(Me.TextBoxIso3.Text) Then Return
         Dim FileInfo As System.IO.FileInfo
         FileInfo = My.Computer.FileSystem.GetFileInfo(Me.TextBoxIso3.Text)
 
@@ -466,7 +478,7 @@ Public Class Form1
     End Sub
 
     Private Sub Convert2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Convert2.Click
-        Me.teller = 0
+        Me.teller3 = 0
         TimerProgressbar3.Start()
 
         Dim mThread As New Threading.Thread(AddressOf CMDAutomate4)
@@ -474,13 +486,13 @@ Public Class Form1
     End Sub
 
     Private Sub BrowseWbfs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseWbfs.Click
-        OpenFileDialogWbfs.ShowDialog()
+        If OpenFileDialogWbfs.ShowDialog() <> DialogResult.OK Then Return
         Dim file1 As String = OpenFileDialogWbfs.FileName
         Me.TextBoxWbfs2.Text = Chr(34) & file1 & Chr(34)
     End Sub
 
     Private Sub SaveIso2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveIso2.Click
-        SaveFileDialogIso.ShowDialog()
+        If SaveFileDialogIso.ShowDialog() <> DialogResult.OK Then Return
         Dim file1 As String = SaveFileDialogIso.FileName
         Me.TextBoxIso3.Text = Chr(34) & file1 & Chr(34)
     End Sub
@@ -498,16 +510,16 @@ Public Class Form1
     End Sub
 
     Private Sub TimerProgressbar2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerProgressbar2.Tick
-        Me.teller += 1
-        Me.ProgressBar2.Value = Me.teller
+        Me.teller2 += 1
+        Me.ProgressBar2.Value = Me.teller2
         If Me.ProgressBar2.Value = Me.ProgressBar2.Maximum Then
             TimerProgressbar2.Stop()
         End If
     End Sub
 
     Private Sub TimerProgressbar3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerProgressbar3.Tick
-        Me.teller += 1
-        Me.ProgressBar3.Value = Me.teller
+        Me.teller3 += 1
+        Me.ProgressBar3.Value = Me.teller3
         If Me.ProgressBar3.Value = Me.ProgressBar3.Maximum Then
             TimerProgressbar3.Stop()
         End If
