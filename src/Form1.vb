@@ -80,7 +80,7 @@ Public Class Form1
     ''' The bar is a time estimate, not real progress. It moves one step per tick, so with the
     ''' default Maximum of 100 and a 3400 ms interval it fills in 340 seconds.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerProgressbar.Tick
+    Private Sub TimerProgressbar_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerProgressbar.Tick
         Me.teller += 1
         Me.ProgressBar1.Value = Me.teller
         ' Stopping at Maximum keeps teller from pushing Value past the range the bar accepts.
