@@ -143,7 +143,7 @@ Public Class Form1
 
         ' Sets the bar to full when the tool finishes, however far the timer has got.
         Me.Invoke(Sub()
-                      Me.ProgressBar1.Value = 100
+                      Me.ProgressBar1.Value = Me.ProgressBar1.Maximum
                       TimerProgressbar.Stop()
                   End Sub)
         player.SoundLocation = "Files\complete.wav"
@@ -362,7 +362,7 @@ Public Class Form1
 
 
         Me.Invoke(Sub()
-                      Me.ProgressBar2.Value = 100
+                      Me.ProgressBar2.Value = Me.ProgressBar2.Maximum
                       TimerProgressbar2.Stop()
                   End Sub)
         player.SoundLocation = "Files\complete.wav"
@@ -443,7 +443,7 @@ Public Class Form1
         Me.Invoke(Finished4)
 
         Me.Invoke(Sub()
-                      Me.ProgressBar3.Value = 100
+                      Me.ProgressBar3.Value = Me.ProgressBar3.Maximum
                       TimerProgressbar3.Stop()
                   End Sub)
         player.SoundLocation = "Files\complete.wav"
