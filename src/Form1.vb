@@ -149,11 +149,10 @@ Public Class Form1
         player.SoundLocation = "Files\complete.wav"
         player.Load()
         player.Play()
-        Dim remove2 As String = Me.TextBoxIso.Text
         ' The browse handlers add quotes so cmd keeps paths with spaces together. File APIs need
         ' the bare path, so the quotes are removed before GetFileInfo.
-        Dim renew As String = remove2.Replace(Chr(34).ToString, String.Empty)
-        Me.Invoke(Sub() Me.TextBoxIso.Text = renew)
+        Dim unquotedPath As String = Me.TextBoxIso.Text.Replace(Chr(34).ToString, String.Empty)
+        Me.Invoke(Sub() Me.TextBoxIso.Text = unquotedPath)
 
         If Not File.Exists(Me.TextBoxIso.Text) Then Return
         Dim FileInfo As System.IO.FileInfo
@@ -368,9 +367,8 @@ Public Class Form1
         player.SoundLocation = "Files\complete.wav"
         player.Load()
         player.Play()
-        Dim remove2 As String = Me.TextBoxIso2.Text
-        Dim renew As String = remove2.Replace(Chr(34).ToString, String.Empty)
-        Me.Invoke(Sub() Me.TextBoxIso2.Text = renew)
+        Dim unquotedPath As String = Me.TextBoxIso2.Text.Replace(Chr(34).ToString, String.Empty)
+        Me.Invoke(Sub() Me.TextBoxIso2.Text = unquotedPath)
 
         If Not File.Exists(Me.TextBoxIso2.Text) Then Return
         Dim FileInfo As System.IO.FileInfo
@@ -449,9 +447,8 @@ Public Class Form1
         player.SoundLocation = "Files\complete.wav"
         player.Load()
         player.Play()
-        Dim remove2 As String = Me.TextBoxIso3.Text
-        Dim renew As String = remove2.Replace(Chr(34).ToString, String.Empty)
-        Me.Invoke(Sub() Me.TextBoxIso3.Text = renew)
+        Dim unquotedPath As String = Me.TextBoxIso3.Text.Replace(Chr(34).ToString, String.Empty)
+        Me.Invoke(Sub() Me.TextBoxIso3.Text = unquotedPath)
 
         If Not File.Exists(Me.TextBoxIso3.Text) Then Return
         Dim FileInfo As System.IO.FileInfo
